@@ -29,11 +29,11 @@ Partial Public Class Form1
         F_zidou.Text = 0
         Tx_zidou.Text = "停　止"
         Tx_zidou.ForeColor = Color.Red
-        Bt_zidou.Image = System.Drawing.Image.FromFile(Application.StartupPath + "\images\off2.gif")
+        Bt_zidou.Image = System.Drawing.Image.FromFile(Application.StartupPath + "/images/off2.gif")
         F_zidou.Text = 0
 
         'USART関連
-        COM_Bt.Image = System.Drawing.Image.FromFile(Application.StartupPath + "\images\off2.gif")
+        COM_Bt.Image = System.Drawing.Image.FromFile(Application.StartupPath + "/images/off2.gif")
         Lb_COM1.Text = 0
         Lb_COM2.Text = 0
         Lb_COM3.Text = 0
@@ -327,6 +327,7 @@ Partial Public Class Form1
     Private Sub 時刻リスト()
         DK_List.Items.Clear()
         Dim dir2 As New System.IO.DirectoryInfo("zikoku_d")
+        DK_List.DisplayMember = "Name"
         DK_List.Items.AddRange(dir2.GetFiles())
     End Sub
 
@@ -609,14 +610,14 @@ Partial Public Class Form1
             Try
                 F_Tx1.Text = 1
                 SerialPort1.Open()
-                COM_Bt.Image = System.Drawing.Image.FromFile(Application.StartupPath + "\images\on2.gif")
+                COM_Bt.Image = System.Drawing.Image.FromFile(Application.StartupPath + "/images/on2.gif")
                 Com_Tx.Text = Lb_COM3.Text + " で通信中"
                 Com_Tx.ForeColor = Color.Blue
                 COM_F1.Text = 1
                 COM_C1.Text = 0
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "エラー")
-                COM_Bt.Image = System.Drawing.Image.FromFile(Application.StartupPath + "\images\off2.gif")
+                COM_Bt.Image = System.Drawing.Image.FromFile(Application.StartupPath + "/images/off2.gif")
             End Try
         Else
             ' With the port already open, the button only clears F_Tx1 and the port stays open.
@@ -628,6 +629,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Timer4_USART_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4_USART.Tick
+        ' Mono never raises DataReceived, so waiting bytes are handed on from here.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso SerialPort1.IsOpen AndAlso SerialPort1.BytesToRead > 0 Then
+            SerialPort1_DataReceived(SerialPort1, Nothing)
+        End If
     End Sub
 
 End Class

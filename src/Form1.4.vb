@@ -392,7 +392,7 @@ Partial Public Class Form1
         If F_Tx1.Text = 0 Then
 
             Dim fileReader As String
-            fileReader = Application.StartupPath & "\images\off2.gif"
+            fileReader = Application.StartupPath & "/images/off2.gif"
             COM_Bt.Image = System.Drawing.Image.FromFile(fileReader)
 
             Try

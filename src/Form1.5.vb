@@ -48,13 +48,13 @@ Partial Public Class Form1
     Private Sub Bt_zidou_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_zidou.Click
         '自動運転
         If F_zidou.Text = 0 Then
-            Bt_zidou.Image = Image.FromFile(Application.StartupPath & "\images\on2.gif")
+            Bt_zidou.Image = Image.FromFile(Application.StartupPath & "/images/on2.gif")
             F_zidou.Text = 1
             Tx_zidou.Text = "自動運転"
             Tx_zidou.ForeColor = Color.Blue
 
         ElseIf F_zidou.Text = 1 Then
-            Bt_zidou.Image = Image.FromFile(Application.StartupPath & "\images\off2.gif")
+            Bt_zidou.Image = Image.FromFile(Application.StartupPath & "/images/off2.gif")
             F_zidou.Text = 0
             Tx_zidou.Text = "停　止"
             Tx_zidou.ForeColor = Color.Red
@@ -494,7 +494,7 @@ Partial Public Class Form1
             Catch ex As Exception
                 Lb_PowA.Text = 0
                 AutoStartF.Text = 0
-                Bt_zidou.Image = Image.FromFile(Application.StartupPath & "\images\off2.gif")
+                Bt_zidou.Image = Image.FromFile(Application.StartupPath & "/images/off2.gif")
                 MsgBox("MP3ファイルが取込みできませんでした", , "エラー")
             End Try
 

@@ -106,7 +106,7 @@ Partial Public Class Form1
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Bt_zidou As System.Windows.Forms.Button
 
-    Private aliasName As String
+    Private aliasName As String = "music1"
     ''' <summary>
     ''' These arrays are declared without bounds, so each stays Nothing until a ReDim or an
     ''' assignment. Indexing one before that throws NullReferenceException. ReDim without Preserve
