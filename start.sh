@@ -3,7 +3,7 @@
 # the program lists one end as /dev/ttyUSB0, and the board stand-in answers on the other.
 set -euo pipefail
 cd "$(dirname "$0")"
-bash build.sh > /dev/null
+bash build.sh
 stubs=$PWD/stubs/bin
 export MONO_IOMAP=all LD_LIBRARY_PATH=$stubs
 socat pty,raw,echo=0,link=/dev/ttyUSB0 pty,raw,echo=0,link=/tmp/board &
