@@ -4,22 +4,15 @@ Imports System.Text
 ' Automatic runs: a due train's program file is checked, listed and run step by step.
 <TestFixture>
 Public Class AutomaticRunTests
+    Inherits FormFixture
 
-    Private form As Form1
     Private written As New List(Of String)
 
     ' The MCI entry Form1 plays through (the stand-in here).
     Private Declare Auto Function mciSendString Lib "winmm.dll" (command As String, buffer As StringBuilder, size As Integer, hwndCallback As IntPtr) As Integer
 
-    <SetUp>
-    Public Sub Open()
-        form = OpenForm()
-    End Sub
-
     <TearDown>
-    Public Sub Close()
-        form.SerialPort1.Close()
-        form.Close()
+    Public Sub DeleteWritten()
         For Each file In written
             IO.File.Delete(file)
         Next

@@ -1,20 +1,17 @@
 ' The controller board on the serial port: packets out, frames in, points and power.
 <TestFixture>
 Public Class ControllerTests
+    Inherits FormFixture
 
-    Private form As Form1
     Private line As BoardLine
 
     <SetUp>
-    Public Sub Open()
-        form = OpenForm()
+    Public Sub OpenLine()
         line = New BoardLine()
     End Sub
 
     <TearDown>
-    Public Sub Close()
-        form.SerialPort1.Close()
-        form.Close()
+    Public Sub CloseLine()
         line.Dispose()
     End Sub
 

@@ -3,19 +3,17 @@ Imports System.Text
 ' The departure board: choosing a timetable fills the five lines; due trains are flagged.
 <TestFixture>
 Public Class DepartureBoardTests
+    Inherits FormFixture
 
-    Private form As Form1
     Private Const Timetable As String = "board_test.csv"
 
     <SetUp>
-    Public Sub Open()
-        form = OpenForm()
+    Public Sub StartClock()
         Tick(form, "Timer1_Zikoku_Tick")
     End Sub
 
     <TearDown>
-    Public Sub Close()
-        form.Close()
+    Public Sub DeleteTimetable()
         File.Delete(Path.Combine("zikoku_d", Timetable))
     End Sub
 

@@ -54,3 +54,21 @@ Public Module FormHarness
     End Function
 
 End Module
+
+' Each test gets the main form afresh, closed with its port after the test.
+Public MustInherit Class FormFixture
+
+    Protected form As Form1
+
+    <SetUp>
+    Public Sub OpenMainForm()
+        form = OpenForm()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseMainForm()
+        form.SerialPort1.Close()
+        form.Close()
+    End Sub
+
+End Class

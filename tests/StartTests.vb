@@ -1,17 +1,6 @@
 <TestFixture>
 Public Class StartTests
-
-    Private form As Form1
-
-    <SetUp>
-    Public Sub Open()
-        form = OpenForm()
-    End Sub
-
-    <TearDown>
-    Public Sub Close()
-        form.Close()
-    End Sub
+    Inherits FormFixture
 
     <Test>
     Public Sub StartShowsStationNameAndTimetableList()
