@@ -261,6 +261,8 @@ Partial Public Class Form1
                     End Try
                 ElseIf scount = 10 Then
                     自動運転ファイル展開()
+                    ' A program that failed to load or checked NG is in state 3, with its message.
+                    If Au_F1.Text = 3 Then Exit Sub
                     Dim s As String
                     s = TxD_1_5.Text
                     Tx_Auto1.Text = s + " は記述OK"
@@ -463,12 +465,15 @@ Partial Public Class Form1
             w_a = 0
             w_b = 0
             'まずデータの縦横のサイズを取得する
-            While Not objPrsr.EndOfData
-                stCsv = objPrsr.ReadFields()
-                w_b = stCsv.Length
-                w_a += 1
-            End While
-            objPrsr.Close()
+            Try
+                While Not objPrsr.EndOfData
+                    stCsv = objPrsr.ReadFields()
+                    w_b = stCsv.Length
+                    w_a += 1
+                End While
+            Finally
+                objPrsr.Close()
+            End Try
         End With
 
         sp_a.Text = w_a
@@ -482,16 +487,19 @@ Partial Public Class Form1
         w_c = 0
         objPrsr = New TextFieldParser(fpath, System.Text.Encoding.GetEncoding("Shift_JIS"))
         objPrsr.SetDelimiters(",")
-        While Not objPrsr.EndOfData
-            stCsv = objPrsr.ReadFields()
-            ' Every row needs at least as many fields as the last row, or stCsv(ix) throws. Extra
-            ' fields are dropped.
-            For ix = 0 To w_b
-                DSP1(w_c, ix) = stCsv(ix)
-            Next
-            w_c = w_c + 1
-        End While
-        objPrsr.Close()
+        Try
+            While Not objPrsr.EndOfData
+                stCsv = objPrsr.ReadFields()
+                ' Every row needs at least as many fields as the last row, or stCsv(ix) throws.
+                ' Extra fields are dropped.
+                For ix = 0 To w_b
+                    DSP1(w_c, ix) = stCsv(ix)
+                Next
+                w_c = w_c + 1
+            End While
+        Finally
+            objPrsr.Close()
+        End Try
     End Sub
 
     Private Sub 電光カラー１読込()
@@ -506,12 +514,15 @@ Partial Public Class Form1
             w_a = 0
             w_b = 0
             'まずデータの縦横のサイズを取得する
-            While Not objPrsr.EndOfData
-                stCsv = objPrsr.ReadFields()
-                w_b = stCsv.Length
-                w_a += 1
-            End While
-            objPrsr.Close()
+            Try
+                While Not objPrsr.EndOfData
+                    stCsv = objPrsr.ReadFields()
+                    w_b = stCsv.Length
+                    w_a += 1
+                End While
+            Finally
+                objPrsr.Close()
+            End Try
         End With
 
         DK_C1a.Text = w_a
@@ -524,14 +535,17 @@ Partial Public Class Form1
         w_c = 0
         objPrsr = New TextFieldParser(fpath, System.Text.Encoding.GetEncoding("Shift_JIS"))
         objPrsr.SetDelimiters(",")
-        While Not objPrsr.EndOfData
-            stCsv = objPrsr.ReadFields()
-            For ix = 0 To w_b
-                DSP2(w_c, ix) = stCsv(ix)
-            Next
-            w_c = w_c + 1
-        End While
-        objPrsr.Close()
+        Try
+            While Not objPrsr.EndOfData
+                stCsv = objPrsr.ReadFields()
+                For ix = 0 To w_b
+                    DSP2(w_c, ix) = stCsv(ix)
+                Next
+                w_c = w_c + 1
+            End While
+        Finally
+            objPrsr.Close()
+        End Try
     End Sub
 
     Private Sub 電光ネーム()

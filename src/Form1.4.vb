@@ -388,12 +388,15 @@ Partial Public Class Form1
     Private Sub Timer6_Tx_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6_Tx.Tick
 
 
-        ' While transmission is off, the port is closed and the image reloaded on every tick.
+        ' While transmission is off, the port is closed and the image reloaded on every tick;
+        ' the image it replaces is disposed.
         If F_Tx1.Text = 0 Then
 
             Dim fileReader As String
             fileReader = Application.StartupPath & "/images/off2.gif"
+            Dim oldImage As Image = COM_Bt.Image
             COM_Bt.Image = System.Drawing.Image.FromFile(fileReader)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             Try
                 SerialPort1.Close()

@@ -76,7 +76,7 @@ Partial Public Class Form1
         Dim rowcount As Integer
         Dim cnt As Integer
 
-        Dim reader As FileIO.TextFieldParser
+        Dim reader As FileIO.TextFieldParser = Nothing
         Dim ary() As String
         Dim myFileName As String
         Dim myfilename1 As String
@@ -95,8 +95,8 @@ Partial Public Class Form1
             While Not reader.EndOfData
                 ary = reader.ReadFields()
 
-                rowcount = ary.Length
-                ' colcount counts lines and rowcount keeps the field count of the last line read,
+                If ary.Length > rowcount Then rowcount = ary.Length
+                ' colcount counts lines and rowcount keeps the largest field count of any line,
                 ' so DSP3 is indexed (line, field).
                 colcount += 1
 
@@ -110,7 +110,7 @@ Partial Public Class Form1
             colcount -= 1
             rowcount -= 1
 
-            ' Upper bounds are inclusive, hence the decrements: a 10-line file whose last line has
+            ' Upper bounds are inclusive, hence the decrements: a 10-line file whose longest line has
             ' 2 fields gives DSP3(9, 1).
             ReDim DSP3(colcount, rowcount)
 
@@ -122,11 +122,10 @@ Partial Public Class Form1
 
             While Not reader.EndOfData
                 ary = reader.ReadFields()
-                ' Every line is read for exactly rowcount + 1 fields. Extra fields are dropped,
-                ' and a shorter line throws here, which lands in the outer Catch and abandons the
-                ' whole load.
+                ' Every line is read for rowcount + 1 fields, and those a shorter line lacks are
+                ' left empty.
                 For i = 0 To rowcount
-                    DSP3(cnt, i) = ary(i)
+                    DSP3(cnt, i) = If(i < ary.Length, ary(i), "")
                 Next
                 cnt += 1
             End While
@@ -155,9 +154,9 @@ Partial Public Class Form1
                 kaig = stbf1.PadLeft(4, "0")
                 setu = ""
 
-                ' Any exception on one line, including a missing field 1 or a non-numeric value
-                ' where a number is compared, is reported as a comma error, and checking goes on
-                ' with the next line.
+                ' Any exception on one line, such as a missing field 1 or a non-numeric or empty
+                ' value where a number is compared, is reported as a comma error, and checking
+                ' goes on with the next line.
                 Try
 
                     namae = "xx不明xx"
@@ -175,6 +174,13 @@ Partial Public Class Form1
 
                     ElseIf DSP3(j, 0) = "t" Then
                         namae = "時間"
+                        ' The step counts whole ticks from 0, so it must be a whole number.
+                        If DSP3(j, 1) >= 0 And DSP3(j, 1) Mod 1 = 0 Then
+                            '--------------------------------------
+                        Else
+                            setu = "※記述エラー"
+                            Au_ok.Text = 1
+                        End If
 
                     ElseIf DSP3(j, 0) = "td" Then
                         namae = "時刻"
@@ -299,10 +305,16 @@ Partial Public Class Form1
             Else
                 Tx_PGok.ForeColor = Color.Red
                 Tx_PGok.Text = "プログラムNG"
+                ' A program with a bad line is not run.
+                Au_F1.Text = "3"
+                Tx_Auto1.Text = TxD_1_5.Text & " は 記述エラーにより読込できませんでした"
+                Tx_Auto1.ForeColor = Color.Red
             End If
 
 
         Catch ex As Exception
+            ' The parser that failed is closed here.
+            If reader IsNot Nothing Then reader.Close()
             ' Au_F1 is also set to 3 when a run ends normally.
             Au_F1.Text = "3"
             Dim file1 As String = TxD_1_5.Text
@@ -448,12 +460,12 @@ Partial Public Class Form1
 
             '**   pi = 電ポ設定(a=分 b=直)
         ElseIf je1 = "pi" Then
-            ' This step has two phases. The first call sets au_pf and issues the point command if
-            ' Rbit11_2 reads 0. Later calls wait for Rbit11_2 to read 0, then advance and clear
-            ' au_pf, so the next pi starts in the first phase again.
+            ' This step has two phases. The first call that finds Rbit11_2 at 0 sets au_pf and
+            ' issues the point command. Later calls wait for Rbit11_2 to read 0, then advance and
+            ' clear au_pf, so the next pi starts in the first phase again.
             If au_pf.Text = 0 Then
-                au_pf.Text = 1
                 If Rbit11_2.Text = 0 Then
+                    au_pf.Text = 1
                     If je2 = "a1" Then
                         '**   電ポ設定 = a1
                         Call P1a()
@@ -511,6 +523,14 @@ Partial Public Class Form1
                     kosuu = kosuu + 1
                     Au_PGNo1.Text = kosuu
                 End If
+            End If
+
+            '**   td = 時刻
+        ElseIf je1 = "td" Then
+            ' The step waits until the clock reads the given HH:mm:ss.
+            If je2 = Now.ToString("HH:mm:ss") Then
+                kosuu = kosuu + 1
+                Au_PGNo1.Text = kosuu
             End If
 
             '**   ;  コメント

@@ -39,15 +39,44 @@ Public Class AutomaticRunTests
     End Function
 
     <Test>
-    Public Sub ListingMarksEachBadLineAndProgramNG()
+    Public Sub ListingMarksEachBadLineAndProgramNGIsNotRun()
         Write(Path.Combine("program", "bad_test.txt"), "pw,50", "zz,1", "pw,abc", "d,0")
-        Due("bad_test.txt", 12)
+        Due("bad_test.txt", 22)
         Dim listing = form.Tx_Program.Lines
         Assert.That(listing(1), [Is].EqualTo("0001 : pw【パワー 50】　"))
         Assert.That(listing(2), [Is].EqualTo("0002 : zz【xx不明xx 1】　※記述エラー"))
         Assert.That(listing(3), [Is].EqualTo("0003 : ※ ,(ｶﾝﾏ) 区切ｴﾗｰ"))
         Assert.That(listing(4), [Is].EqualTo("0004 : d 【前進=0 /後退=1 0】　"))
         Assert.That(form.Tx_PGok.Text, [Is].EqualTo("プログラムNG"))
+        Assert.That(form.Tx_Auto1.Text, [Is].EqualTo("bad_test.txt は 記述エラーにより読込できませんでした"))
+        Assert.That(form.AutoStartF.Text, [Is].EqualTo("0"))
+    End Sub
+
+    <Test>
+    Public Sub LinesOfAnyFieldCountAreListedAndRun()
+        Write(Path.Combine("program", "fields_test.txt"), "pw,5,slowly", "d,1", ";")
+        Due("fields_test.txt", 22)
+        Dim listing = form.Tx_Program.Lines
+        Assert.That(listing(1), [Is].EqualTo("0001 : pw【パワー 5】　"))
+        Assert.That(listing(3), [Is].EqualTo("0003 : ; 【コメント 】　"))
+        Assert.That(form.Tx_PGok.Text, [Is].EqualTo("プログラムOK"))
+        Tick(form, "Timer6_Tx_Tick", 8)
+        Assert.That(form.Lb_PowA.Text, [Is].EqualTo("5"))
+        Assert.That(form.Tx_Auto1.Text, [Is].EqualTo("fields_test.txt は 自動運転終了"))
+    End Sub
+
+    <Test>
+    Public Sub TimeOfDayStepWaitsForTheClock()
+        Dim at = Now.AddSeconds(2)
+        Write(Path.Combine("program", "td_test.txt"), "td," & at.ToString("HH:mm:ss"))
+        Due("td_test.txt", 22)
+        Tick(form, "Timer6_Tx_Tick")
+        Assert.That(CurrentStep(), [Is].EqualTo("0"))
+        While Now < at.AddSeconds(1) AndAlso form.AutoStartF.Text = "1"
+            Tick(form, "Timer6_Tx_Tick")
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.That(form.Tx_Auto1.Text, [Is].EqualTo("td_test.txt は 自動運転終了"))
     End Sub
 
     <Test>

@@ -76,9 +76,11 @@ Public Class ControllerTests
         line.Connect(form)
         Tick(form, "Timer3_COM_Tick", 5)
         Assert.That(CloseMessageBox(Sub() Tick(form, "Timer3_COM_Tick")), [Is].EqualTo("通信エラー"))
+        Dim shown = form.COM_Bt.Image
         Tick(form, "Timer6_Tx_Tick")
         Assert.That(form.SerialPort1.IsOpen, [Is].False)
         Assert.That(form.Com_Tx.Text, [Is].EqualTo("停　止"))
+        Assert.That(Function() shown.Width, Throws.ArgumentException, "the image replaced on each tick is disposed")
     End Sub
 
     <Test>
