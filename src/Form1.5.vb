@@ -60,8 +60,10 @@ Partial Public Class Form1
             Tx_zidou.ForeColor = Color.Red
             '電力
             Lb_PowA.Text = 0
-            ' Stopping also sets the power label to 0 and clears AutoStartF.
+            ' Stopping also sets the power label to 0 and clears AutoStartF, and ends the run in
+            ' state 3, so the next due train can start one.
             AutoStartF.Text = 0
+            Au_F1.Text = 3
 
         End If
 

@@ -150,6 +150,7 @@ Public Class AutomaticRunTests
         CallPrivate(form, "Bt_zidou_Click")
         Assert.That(form.Lb_PowA.Text, [Is].EqualTo("0"))
         Assert.That(form.Tx_zidou.Text, [Is].EqualTo("停　止"))
+        Assert.That(form.Au_F1.Text, [Is].EqualTo("3"), "the run has ended, so a later train can start one")
         Tick(form, "Timer6_Tx_Tick", 2)
         Assert.That(form.Au_C1.Text, [Is].EqualTo("1"))
     End Sub
