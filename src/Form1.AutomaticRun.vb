@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     'マルチメデイア（MIDI等）を再生するためのWin32APIを再生させる(2)
 

@@ -2,7 +2,6 @@ Imports System.Media
 Imports System.Net.Sockets
 Imports System.Drawing
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
 
     Private Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived

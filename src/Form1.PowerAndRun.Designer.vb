@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents CBox3 As System.Windows.Forms.ComboBox
     Friend WithEvents Lb_PowUP As System.Windows.Forms.Label

@@ -3,7 +3,6 @@ Imports System.Text
 Imports Microsoft.VisualBasic.FileIO
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' The colour table, the name file and the zikoku_d folder are read with no error handling, so
