@@ -144,14 +144,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Henkan10_2()
-        Dim decValue, binValue As Integer
+        Dim decValue As Integer
 
-        decValue = CInt(Henkan2_in.Text)
-        ' The binary digits pass through an Integer. Up to 255 ("11111111") fits in an Int32, so
-        ' no digits are lost.
-        binValue = Convert.ToString(decValue, 2) '2進数変換
+        decValue = Henkan2_in.Text
         Dim binText As String
-        binText = binValue
+        binText = Convert.ToString(decValue, 2) '2進数変換
         ' Padding gives exactly 8 characters, so the caller's Substring(0..7) calls stay in range.
         binText = binText.PadLeft(8, "0"c) '頭０追加
         Henkan2_out.Text = binText
@@ -391,10 +388,8 @@ Partial Public Class Form1
         ' the image it replaces is disposed.
         If F_Tx1.Text = 0 Then
 
-            Dim fileReader As String
-            fileReader = Application.StartupPath & "/images/off2.gif"
             Dim oldImage As Image = COM_Bt.Image
-            COM_Bt.Image = System.Drawing.Image.FromFile(fileReader)
+            COM_Bt.Image = System.Drawing.Image.FromFile(Application.StartupPath & "/images/off2.gif")
             If oldImage IsNot Nothing Then oldImage.Dispose()
 
             Try
@@ -460,9 +455,7 @@ Partial Public Class Form1
                 Dim sendData() As Byte = {254, PowA, PowB, Frc, Add1, AA6}
 
                 'send
-                Dim j As Integer = 0
-                Dim k As Integer = sendData.Length
-                SerialPort1.Write(sendData, j, k)
+                SerialPort1.Write(sendData, 0, sendData.Length)
 
             End If
 

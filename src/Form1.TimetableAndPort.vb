@@ -127,7 +127,7 @@ Partial Public Class Form1
 
         Dim Dk1Za, Dk2Za, Dk3Za, Dk4Za, Dk5Za, S_timeX As String
         Dim S_times As String
-        S_times = DateAndTime.Now.ToString("HH:mm:ss")
+        S_times = Now.ToString("HH:mm:ss")
         Lb_time2.Text = Now.ToString("HH:mm")
         Dim S_time1, S_time2 As String
         S_time1 = Now.ToString("HH:mm")
