@@ -19,12 +19,12 @@ Partial Public Class Form1
             Next
         Catch ex As Exception
             '例外が発生したときの処理
-            Dim dlg2 As New MyDelegate2(AddressOf Me.TXeroor)
+            Dim dlg2 As New MyDelegate2(AddressOf Me.TXerror)
             Me.Invoke(dlg2)
 
         End Try
     End Sub
-    Public Sub TXeroor()
+    Public Sub TXerror()
     End Sub
 
     Private Sub AddTextHex2(ByVal ivalue As Integer)
